@@ -1,0 +1,6 @@
+Partial Class RPOIxtelin
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Friend WithEvents lblUser As DevExpress.XtraReports.UI.XRLabel
+
+End Class
