@@ -278,7 +278,7 @@ Public Class Ixtelin
             Errorcheck = "StoreBrandName"
             rptPOConsolidation.lblStoreBrandName.Text = StoreNode.Attributes("StoreBrandName").Value
 
-            strFormatCurrency = New Text.StringBuilder
+            strFormatCurrency = New System.Text.StringBuilder
             Errorcheck = "Ixtelin StoreDetails"
 
             If StoreNode.Attributes("Address1").Value <> "" Then
@@ -310,7 +310,7 @@ Public Class Ixtelin
 
 
             '---- Store TIN And CST NO for Site Direct
-            strFormatCurrency = New Text.StringBuilder
+            strFormatCurrency = New System.Text.StringBuilder
             If StoreNode.Attributes("TINNumber").Value <> "" Then
                 rptPOConsolidation.lblHeaderVAT.Text = StoreNode.Attributes("TINNumber").Value
             End If
@@ -320,7 +320,7 @@ Public Class Ixtelin
 
             'End
             Errorcheck = "Ixtelin WarehouseDetails"
-            strFormatCurrency = New Text.StringBuilder
+            strFormatCurrency = New System.Text.StringBuilder
             If WHNode.Attributes("Address1").Value <> "" Then
                 strFormatCurrency.Append(WHNode.Attributes("Address1").Value & ",")
             End If
@@ -352,7 +352,7 @@ Public Class Ixtelin
             ' in that branch above.
             SupplierNode = SupplierXML.SelectSingleNode("//SupplierDetails/Supplier")
 
-            strFormatCurrency = New Text.StringBuilder
+            strFormatCurrency = New System.Text.StringBuilder
             If SupplierNode.Attributes("SupplierName").Value <> "" Then
                 strFormatCurrency.Append(SupplierNode.Attributes("SupplierName").Value & "," & Chr(13) + Chr(10))
             End If
