@@ -13,7 +13,7 @@ export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 sql() { mariadb --no-defaults --default-character-set=utf8mb4 --socket="$RUN/mysql.sock" -uroot "$@"; }
 
 build() {
-    dotnet build "$ROOT/tests/Fennoren.PO.Transaction.Tests.vbproj" -nologo -v q
+    dotnet build "$ROOT/tests/Fennoren.PO.Transaction.Tests.vbproj" -nologo -v q -clp:ErrorsOnly
 }
 
 start_db() {
