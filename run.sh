@@ -8,7 +8,7 @@ RUN="$ROOT/.run"
 DB_PORT=3307        # as in src/web.config and tests/App.config
 SITE_PORT=8090      # as in tests/App.config
 FASTCGI_PORT=9090
-export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+export DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 
 sql() { mariadb --no-defaults --default-character-set=utf8mb4 --socket="$RUN/mysql.sock" -uroot "$@"; }
 
