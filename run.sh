@@ -28,7 +28,6 @@ start_db() {
 }
 
 start_site() {
-    mkdir -p "$RUN"
     sed "s#@RUN@#$RUN#g; s#@PORT@#$SITE_PORT#g; s#@FASTCGI_PORT@#$FASTCGI_PORT#g" "$ROOT/stubs/host/nginx.conf" >"$RUN/nginx.conf"
     fastcgi-mono-server4 /applications=/:"$ROOT/src" /socket=tcp:127.0.0.1:$FASTCGI_PORT >"$RUN/fastcgi.log" 2>&1 &
     echo $! >"$RUN/fastcgi.pid"

@@ -99,7 +99,7 @@ END//
 CREATE PROCEDURE ssp_GetStoreDetails4PrintOut(IN Code VARCHAR(20))
 BEGIN
     SELECT IFNULL((SELECT CONCAT('<StoreDetails><Store',
-            fn_XmlAttribute('WareHouseCode', IFNULL(WareHouseCode, '')), fn_XmlAttribute('StoreBrandName', StoreBrandName),
+            fn_XmlAttribute('WareHouseCode', WareHouseCode), fn_XmlAttribute('StoreBrandName', StoreBrandName),
             fn_XmlAttribute('Address1', Address1), fn_XmlAttribute('Address2', Address2), fn_XmlAttribute('Address3', Address3),
             fn_XmlAttribute('CityName', CityName), fn_XmlAttribute('Pincode', Pincode), fn_XmlAttribute('LandLine', LandLine),
             fn_XmlAttribute('Email', Email), fn_XmlAttribute('TINNumber', TINNumber), fn_XmlAttribute('CSTNumber', CSTNumber),
