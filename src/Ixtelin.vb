@@ -246,20 +246,20 @@ Public Class Ixtelin
             End If
 
             ' For an Integer, Nothing compares as 0, so a warehouse code of 0 or an empty one
-            ' skips the warehouse lookup.
+            ' skips the warehouse lookup, and the warehouse address is left empty.
             If WHCode <> Nothing Then
                 ' Warehouse details come from the store procedure, with the warehouse code passed
                 ' as the store code, and are parsed with the same root-tag check.
                 WarehouseDetails = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(WHCode))
+                If WarehouseDetails.Contains("<StoreDetails>") Then
+                    WHXML = New XmlDocument
+                    WHXML.LoadXml(WarehouseDetails)
+                Else
+                    Throw New ApplicationException(WarehouseDetails & "-" & "ssp_GetStoreDetails4PrintOut For Warehouse")
+                End If
+                'end
+                WHNode = WHXML.SelectSingleNode("//StoreDetails/Store")
             End If
-            If WarehouseDetails.Contains("<StoreDetails>") Then
-                WHXML = New XmlDocument
-                WHXML.LoadXml(WarehouseDetails)
-            Else
-                Throw New ApplicationException(WarehouseDetails & "-" & "ssp_GetStoreDetails4PrintOut For Warehouse")
-            End If
-            'end
-            WHNode = WHXML.SelectSingleNode("//StoreDetails/Store")
 
             Errorcheck = "Ixtelin TDate"
             TempPODate = Format(Print_TransactionDate, "dd/MM/yyyy")
@@ -320,72 +320,76 @@ Public Class Ixtelin
 
             'End
             Errorcheck = "Ixtelin WarehouseDetails"
-            strFormatCurrency = New System.Text.StringBuilder
-            If WHNode.Attributes("Address1").Value <> "" Then
-                strFormatCurrency.Append(WHNode.Attributes("Address1").Value & ",")
+            If WHNode Is Nothing = False Then
+                strFormatCurrency = New System.Text.StringBuilder
+                If WHNode.Attributes("Address1").Value <> "" Then
+                    strFormatCurrency.Append(WHNode.Attributes("Address1").Value & ",")
+                End If
+                If WHNode.Attributes("Address2").Value <> "" Then
+                    strFormatCurrency.Append(WHNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
+                End If
+                If WHNode.Attributes("Address3").Value <> "" Then
+                    strFormatCurrency.Append(WHNode.Attributes("Address3").Value & ",")
+                End If
+                If WHNode.Attributes("CityName").Value <> "" And WHNode.Attributes("Pincode").Value <> "" Then
+                    strFormatCurrency.Append(WHNode.Attributes("CityName").Value & " - " & WHNode.Attributes("Pincode").Value)
+                Else
+                    strFormatCurrency.Append(WHNode.Attributes("CityName").Value)
+                End If
+                If WHNode.Attributes("LandLine").Value <> "" Then
+                    strFormatCurrency.Append(",Phone : " & WHNode.Attributes("LandLine").Value)
+                End If
+                If WHNode.Attributes("Email").Value <> "" Then
+                    strFormatCurrency.Append(",Email :" & WHNode.Attributes("Email").Value & ",")
+                End If
+                rptPOConsolidation.lblWarehouseAddress.Text = strFormatCurrency.ToString()
             End If
-            If WHNode.Attributes("Address2").Value <> "" Then
-                strFormatCurrency.Append(WHNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
-            End If
-            If WHNode.Attributes("Address3").Value <> "" Then
-                strFormatCurrency.Append(WHNode.Attributes("Address3").Value & ",")
-            End If
-            If WHNode.Attributes("CityName").Value <> "" And WHNode.Attributes("Pincode").Value <> "" Then
-                strFormatCurrency.Append(WHNode.Attributes("CityName").Value & " - " & WHNode.Attributes("Pincode").Value)
-            Else
-                strFormatCurrency.Append(WHNode.Attributes("CityName").Value)
-            End If
-            If WHNode.Attributes("LandLine").Value <> "" Then
-                strFormatCurrency.Append(",Phone : " & WHNode.Attributes("LandLine").Value)
-            End If
-            If WHNode.Attributes("Email").Value <> "" Then
-                strFormatCurrency.Append(",Email :" & WHNode.Attributes("Email").Value & ",")
-            End If
-            rptPOConsolidation.lblWarehouseAddress.Text = strFormatCurrency.ToString()
             'end
 
 
             '----- for Supplier Address
             Errorcheck = "Ixtelin SupplierDetails"
 
-            ' This needs the header to carry a supplier code, because SupplierXML is loaded only
-            ' in that branch above.
-            SupplierNode = SupplierXML.SelectSingleNode("//SupplierDetails/Supplier")
+            ' An order with no supplier code has no supplier details, so its supplier address,
+            ' phone and TIN cells are left empty.
+            If SupplierXML Is Nothing = False Then
+                SupplierNode = SupplierXML.SelectSingleNode("//SupplierDetails/Supplier")
 
-            strFormatCurrency = New System.Text.StringBuilder
-            If SupplierNode.Attributes("SupplierName").Value <> "" Then
-                strFormatCurrency.Append(SupplierNode.Attributes("SupplierName").Value & "," & Chr(13) + Chr(10))
-            End If
-            If SupplierNode.Attributes("SPAddress1").Value <> "" Then
-                strFormatCurrency.Append(SupplierNode.Attributes("SPAddress1").Value & ",")
-            End If
-            If SupplierNode.Attributes("SPAddress2").Value <> "" Then
-                strFormatCurrency.Append(SupplierNode.Attributes("SPAddress2").Value & ",")
-            End If
-            If SupplierNode.Attributes("SPAddress3").Value <> "" Then
-                strFormatCurrency.Append(SupplierNode.Attributes("SPAddress3").Value & ",")
-            End If
-            If SupplierNode.Attributes("SPCityName").Value <> "" And SupplierNode.Attributes("SPPinCode").Value <> "" Then
-                ' The supplier city line ends with a full stop, unlike the store and warehouse
-                ' lines.
-                strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value & " - " & SupplierNode.Attributes("SPPinCode").Value & ".")
-            Else
-                strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value)
-            End If
+                strFormatCurrency = New System.Text.StringBuilder
+                If SupplierNode.Attributes("SupplierName").Value <> "" Then
+                    strFormatCurrency.Append(SupplierNode.Attributes("SupplierName").Value & "," & Chr(13) + Chr(10))
+                End If
+                If SupplierNode.Attributes("SPAddress1").Value <> "" Then
+                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress1").Value & ",")
+                End If
+                If SupplierNode.Attributes("SPAddress2").Value <> "" Then
+                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress2").Value & ",")
+                End If
+                If SupplierNode.Attributes("SPAddress3").Value <> "" Then
+                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress3").Value & ",")
+                End If
+                If SupplierNode.Attributes("SPCityName").Value <> "" And SupplierNode.Attributes("SPPinCode").Value <> "" Then
+                    ' The supplier city line ends with a full stop, unlike the store and warehouse
+                    ' lines.
+                    strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value & " - " & SupplierNode.Attributes("SPPinCode").Value & ".")
+                Else
+                    strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value)
+                End If
 
-            rptPOConsolidation.cellSupAddress.Text = strFormatCurrency.ToString()
+                rptPOConsolidation.cellSupAddress.Text = strFormatCurrency.ToString()
 
-            '---- End for Supplier Address
+                '---- End for Supplier Address
 
-            '---- Start for Supplier Phone No   
-            If SupplierNode.Attributes("SPMobile").Value <> "" Then
-                rptPOConsolidation.cellSupPhone.Text = SupplierNode.Attributes("SPMobile").Value
-            End If
-            'end 
-            '---- Start for Supplier TIN No
+                '---- Start for Supplier Phone No   
+                If SupplierNode.Attributes("SPMobile").Value <> "" Then
+                    rptPOConsolidation.cellSupPhone.Text = SupplierNode.Attributes("SPMobile").Value
+                End If
+                'end 
+                '---- Start for Supplier TIN No
 
-            If SupplierNode.Attributes("TDTINNumber").Value <> "" Then
-                rptPOConsolidation.cellSupTIN.Text = SupplierNode.Attributes("TDTINNumber").Value
+                If SupplierNode.Attributes("TDTINNumber").Value <> "" Then
+                    rptPOConsolidation.cellSupTIN.Text = SupplierNode.Attributes("TDTINNumber").Value
+                End If
             End If
             'end
             '----- start for PODate 
@@ -562,7 +566,7 @@ Public Class Ixtelin
 
             ' The connection is closed on both success and failure, even if it arrived already
             ' open.
-            If Con.State <> ConnectionState.Closed Then
+            If Con Is Nothing = False AndAlso Con.State <> ConnectionState.Closed Then
                 Con.Close()
             End If
         End Try

@@ -63,6 +63,15 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub StoreWithoutWarehouseIsPrintedWithNoWarehouseAddress()
+        Dim Html As String = GetPageWith("UPDATE Stores SET WareHouseCode = NULL WHERE StoreCode = 1",
+                                         "UPDATE Stores SET WareHouseCode = 2 WHERE StoreCode = 1")
+        Assert.Contains("<div>North Star Retail</div>", Html)
+        Assert.DoesNotContain("Plot 7, MIDC", Html)
+        Assert.DoesNotContain("lblResult", Html)
+    End Sub
+
+    <Fact>
     Public Sub DeclarationFileInTheClientsFolderIsShown()
         Dim Declaration As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "src", "shopaid", "popages", "poprint", "NorthStar", "Declaration", "Declaration.rtf")
         Directory.CreateDirectory(Path.GetDirectoryName(Declaration))
