@@ -81,9 +81,9 @@ Public Class Ixtelin
         Dim PreciosionDataBindValue, Precision4CostTextValue As String
         Dim rptPOConsolidation As RPOIxtelin
         Dim Store As Store
-        Dim strFormatCurrency As New System.Text.StringBuilder
+        Dim strAddress As New System.Text.StringBuilder
         Dim PrintDocumentName As String
-        Dim CDos As DataSet
+        Dim DetailDs As DataSet
         Dim cellHBAmt As XRTableCell
         Dim RowHBAmt As XRTableRow
         Dim TaxBasicAMT As Double = 0
@@ -92,7 +92,6 @@ Public Class Ixtelin
         Dim HBNetRate As Double = 0
         Dim HBTotalTax As Double = 0
         Dim ReportType, ReportWorkerName As String
-        Dim Adam As Integer = Nothing
         Dim TempPODate As String
         Dim PODCopyDs As DataSet
 
@@ -191,9 +190,9 @@ Public Class Ixtelin
 
             If Detail Is Nothing = False Then
                 st = New StringReader(Detail)
-                CDos = New DataSet
-                CDos.ReadXml(st)
-                CDos.Tables(0).TableName = "Products"
+                DetailDs = New DataSet
+                DetailDs.ReadXml(st)
+                DetailDs.Tables(0).TableName = "Products"
             End If
 
 
@@ -278,39 +277,39 @@ Public Class Ixtelin
             Errorcheck = "StoreBrandName"
             rptPOConsolidation.lblStoreBrandName.Text = StoreNode.Attributes("StoreBrandName").Value
 
-            strFormatCurrency = New System.Text.StringBuilder
+            strAddress = New System.Text.StringBuilder
             Errorcheck = "Ixtelin StoreDetails"
 
             If StoreNode.Attributes("Address1").Value <> "" Then
-                strFormatCurrency.Append(StoreNode.Attributes("Address1").Value & ",")
+                strAddress.Append(StoreNode.Attributes("Address1").Value & ",")
             End If
             If StoreNode.Attributes("Address2").Value <> "" Then
                 ' Address2 ends with a line break so the city and contact details start a new line
                 ' of the label.
-                strFormatCurrency.Append(StoreNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
+                strAddress.Append(StoreNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
             End If
             If StoreNode.Attributes("Address3").Value <> "" Then
-                strFormatCurrency.Append(StoreNode.Attributes("Address3").Value & ",")
+                strAddress.Append(StoreNode.Attributes("Address3").Value & ",")
             End If
             ' Attributes(...) gives Nothing for an attribute the procedure omits, so each .Value
             ' here needs the attribute to be present. "And" evaluates both sides, so both CityName
             ' and Pincode must exist.
             If StoreNode.Attributes("CityName").Value <> "" And StoreNode.Attributes("Pincode").Value <> "" Then
-                strFormatCurrency.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value)
+                strAddress.Append(StoreNode.Attributes("CityName").Value & " - " & StoreNode.Attributes("Pincode").Value)
             Else
-                strFormatCurrency.Append(StoreNode.Attributes("CityName").Value)
+                strAddress.Append(StoreNode.Attributes("CityName").Value)
             End If
             If StoreNode.Attributes("LandLine").Value <> "" Then
-                strFormatCurrency.Append(",Phone : " & StoreNode.Attributes("LandLine").Value)
+                strAddress.Append(",Phone : " & StoreNode.Attributes("LandLine").Value)
             End If
             If StoreNode.Attributes("Email").Value <> "" Then
-                strFormatCurrency.Append(",Email :" & StoreNode.Attributes("Email").Value & ",")
+                strAddress.Append(",Email :" & StoreNode.Attributes("Email").Value & ",")
             End If
-            rptPOConsolidation.lblStoreAddress.Text = strFormatCurrency.ToString()
+            rptPOConsolidation.lblStoreAddress.Text = strAddress.ToString()
 
 
             '---- Store TIN And CST NO for Site Direct
-            strFormatCurrency = New System.Text.StringBuilder
+            strAddress = New System.Text.StringBuilder
             If StoreNode.Attributes("TINNumber").Value <> "" Then
                 rptPOConsolidation.lblHeaderVAT.Text = StoreNode.Attributes("TINNumber").Value
             End If
@@ -321,28 +320,28 @@ Public Class Ixtelin
             'End
             Errorcheck = "Ixtelin WarehouseDetails"
             If WHNode Is Nothing = False Then
-                strFormatCurrency = New System.Text.StringBuilder
+                strAddress = New System.Text.StringBuilder
                 If WHNode.Attributes("Address1").Value <> "" Then
-                    strFormatCurrency.Append(WHNode.Attributes("Address1").Value & ",")
+                    strAddress.Append(WHNode.Attributes("Address1").Value & ",")
                 End If
                 If WHNode.Attributes("Address2").Value <> "" Then
-                    strFormatCurrency.Append(WHNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
+                    strAddress.Append(WHNode.Attributes("Address2").Value & "," & Chr(13) + Chr(10))
                 End If
                 If WHNode.Attributes("Address3").Value <> "" Then
-                    strFormatCurrency.Append(WHNode.Attributes("Address3").Value & ",")
+                    strAddress.Append(WHNode.Attributes("Address3").Value & ",")
                 End If
                 If WHNode.Attributes("CityName").Value <> "" And WHNode.Attributes("Pincode").Value <> "" Then
-                    strFormatCurrency.Append(WHNode.Attributes("CityName").Value & " - " & WHNode.Attributes("Pincode").Value)
+                    strAddress.Append(WHNode.Attributes("CityName").Value & " - " & WHNode.Attributes("Pincode").Value)
                 Else
-                    strFormatCurrency.Append(WHNode.Attributes("CityName").Value)
+                    strAddress.Append(WHNode.Attributes("CityName").Value)
                 End If
                 If WHNode.Attributes("LandLine").Value <> "" Then
-                    strFormatCurrency.Append(",Phone : " & WHNode.Attributes("LandLine").Value)
+                    strAddress.Append(",Phone : " & WHNode.Attributes("LandLine").Value)
                 End If
                 If WHNode.Attributes("Email").Value <> "" Then
-                    strFormatCurrency.Append(",Email :" & WHNode.Attributes("Email").Value & ",")
+                    strAddress.Append(",Email :" & WHNode.Attributes("Email").Value & ",")
                 End If
-                rptPOConsolidation.lblWarehouseAddress.Text = strFormatCurrency.ToString()
+                rptPOConsolidation.lblWarehouseAddress.Text = strAddress.ToString()
             End If
             'end
 
@@ -355,28 +354,28 @@ Public Class Ixtelin
             If SupplierXML Is Nothing = False Then
                 SupplierNode = SupplierXML.SelectSingleNode("//SupplierDetails/Supplier")
 
-                strFormatCurrency = New System.Text.StringBuilder
+                strAddress = New System.Text.StringBuilder
                 If SupplierNode.Attributes("SupplierName").Value <> "" Then
-                    strFormatCurrency.Append(SupplierNode.Attributes("SupplierName").Value & "," & Chr(13) + Chr(10))
+                    strAddress.Append(SupplierNode.Attributes("SupplierName").Value & "," & Chr(13) + Chr(10))
                 End If
                 If SupplierNode.Attributes("SPAddress1").Value <> "" Then
-                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress1").Value & ",")
+                    strAddress.Append(SupplierNode.Attributes("SPAddress1").Value & ",")
                 End If
                 If SupplierNode.Attributes("SPAddress2").Value <> "" Then
-                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress2").Value & ",")
+                    strAddress.Append(SupplierNode.Attributes("SPAddress2").Value & ",")
                 End If
                 If SupplierNode.Attributes("SPAddress3").Value <> "" Then
-                    strFormatCurrency.Append(SupplierNode.Attributes("SPAddress3").Value & ",")
+                    strAddress.Append(SupplierNode.Attributes("SPAddress3").Value & ",")
                 End If
                 If SupplierNode.Attributes("SPCityName").Value <> "" And SupplierNode.Attributes("SPPinCode").Value <> "" Then
                     ' The supplier city line ends with a full stop, unlike the store and warehouse
                     ' lines.
-                    strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value & " - " & SupplierNode.Attributes("SPPinCode").Value & ".")
+                    strAddress.Append(SupplierNode.Attributes("SPCityName").Value & " - " & SupplierNode.Attributes("SPPinCode").Value & ".")
                 Else
-                    strFormatCurrency.Append(SupplierNode.Attributes("SPCityName").Value)
+                    strAddress.Append(SupplierNode.Attributes("SPCityName").Value)
                 End If
 
-                rptPOConsolidation.cellSupAddress.Text = strFormatCurrency.ToString()
+                rptPOConsolidation.cellSupAddress.Text = strAddress.ToString()
 
                 '---- End for Supplier Address
 
@@ -444,7 +443,7 @@ Public Class Ixtelin
             ' Tax codes come from the helper's detail set, not the bound lines. Distinct pairs of
             ' code and description keep first-appearance order. A code listed with two
             ' descriptions gives two rows, and each row sums every line of that code.
-            Dim distinctTax As DataTable = CDos.Tables(0).DefaultView.ToTable(True, "PurchaseTaxCode", "VATDescription")
+            Dim distinctTax As DataTable = DetailDs.Tables(0).DefaultView.ToTable(True, "PurchaseTaxCode", "VATDescription")
 
             Taxtable = New DataTable("TAX")
             Taxtable.Columns.Add(New DataColumn("PurchaseTaxCode", System.Type.GetType("System.String")))
@@ -459,10 +458,10 @@ Public Class Ixtelin
                 Dim NetAmount As Decimal = 0
                 Dim VatAmount As Decimal = 0
                 Errorcheck = "27"
-                For i As Int32 = 0 To CDos.Tables(0).Rows.Count - 1
-                    If distinctTax.Rows(nLoopVariable)("PurchaseTaxCode") = CDos.Tables(0).Rows(i)("PurchaseTaxCode") Then
-                        NetAmount += Val(CDos.Tables(0).Rows(i)("NetAmount"))
-                        VatAmount += Val(CDos.Tables(0).Rows(i)("Vat"))
+                For i As Int32 = 0 To DetailDs.Tables(0).Rows.Count - 1
+                    If distinctTax.Rows(nLoopVariable)("PurchaseTaxCode") = DetailDs.Tables(0).Rows(i)("PurchaseTaxCode") Then
+                        NetAmount += Val(DetailDs.Tables(0).Rows(i)("NetAmount"))
+                        VatAmount += Val(DetailDs.Tables(0).Rows(i)("Vat"))
                     End If
                 Next
                 Dim TaxRow As DataRow = Taxtable.NewRow
@@ -476,14 +475,10 @@ Public Class Ixtelin
             Next
             Taxtable.AcceptChanges()
 
-            Dim frm As String
-            Dim dbl As Int32
             Dim fo As Font
 
             Errorcheck = "29"
 
-            frm = "Tahoma"
-            dbl = 8
             fo = New Font("Tahoma", 8.25F, FontStyle.Regular)
 
             Errorcheck = "30"
